@@ -1,0 +1,4 @@
+Partial Class frmSyaryoHensei
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmTrain
+    Inherits System.Windows.Forms.Form
+
+End Class
