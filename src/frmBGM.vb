@@ -185,6 +185,10 @@ Public Class frmBGM
 
     End Sub
 
+    Private Sub rtbBGM00_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub rtbBGM00_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rtbBGM00.MouseMove
 
         Cursor.Current = New Cursor(My.Resources.手ぱー03.Handle)

@@ -364,6 +364,22 @@ Partial Public Class frmRemoCon
     End Sub
 
 
+    Private Sub lblドラッグ_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
+    Private Sub picドラッグ_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
+    Private Sub panバードアイ_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panバードアイ.MouseDown
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
+    Private Sub pic効果音量レバー_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic効果音量レバー.MouseDown
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub lblドラッグ_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
 
         'マウスカーソル変更

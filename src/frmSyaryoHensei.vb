@@ -1,7 +1,7 @@
 Partial Public Class frmSyaryoHensei
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmSyaryoHensei_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmSyaryoHensei_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' 車両編成_load
         If pubstrTSW_列車運行 = "on" Then Call W810_列車運行タイマー制御("pause")
         ' The running sound is paused, but the bridge and crossing sound timers are switched

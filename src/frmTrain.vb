@@ -2,7 +2,7 @@ Partial Public Class frmTrain
     Inherits System.Windows.Forms.Form
 
     ''//フォームロード
-    Private Sub frmTrain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTrain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         W510_前場面のピクチャー収納(0) 'ワーク→ピクチャーオブジェクト
         ' Lets pending window messages, such as repaints, run before the control arrays below are
@@ -233,6 +233,14 @@ Partial Public Class frmTrain
         ' The full-width strip is 15 pixels high.
         frmDensen.Width = pubintスクリーン幅 : frmDensen.Height = 15
 
+    End Sub
+
+    Private Sub picレールドラッグ_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
+    Private Sub pic隧道出口機関車正面_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic隧道出口機関車正面.MouseDown
+        pubpoi_MousePoint = New Point(e.X, e.Y)
     End Sub
 
     Private Sub picレールドラッグ_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)

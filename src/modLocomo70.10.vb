@@ -11,6 +11,15 @@ Partial Module modLocomo70
     '│　戻り値　： なし
     '│　機能説明：
     '└────────────────────────────────────
+    Public Enum e_SamenInPic
+        食堂車 = 3
+        寝台車 = 4
+        自転車置場 = 8
+        掘割 = 11
+        森用トロッコ = 12
+        保線車 = 13
+    End Enum
+
     Public Sub W510_前場面のピクチャー収納(ByVal int現在場面番目 As Integer)
 
         ' Pictures are taken away only by setting Top to the storage position. Scene numbers not

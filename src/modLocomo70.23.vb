@@ -147,10 +147,6 @@ Module modLocomo70
     '歌詞表示
     Public pubintBgm歌詞Ｘ As Integer
     Public pubintBgm歌詞Ｙ As Integer
-    '設定ファイル名
-    Public pubstr設定Ｆ名 As String
-    '歌曲番号
-    Public pubintBgm歌曲番号 As Integer
 
 
     '設定Fileの読み込み処理
@@ -539,6 +535,22 @@ Module modLocomo70
         SW.WriteLine(pubintBgm歌詞Ｙ)
         '書込み完了
         SW.Close()
+    End Sub
+
+    'ステレオ音量設定処理：列車の位置(8:右から進入 … 0:左端、-1,-2:左へ退出)で左右の音量を決める
+    '
+    Public Sub W930_ステレオ音量設定(ByVal int位置 As Integer)
+        Dim sin右 As Single = Math.Max(0, Math.Min(8, int位置)) / 8
+        Dim sin音量 As Single = pubint音量係数 / 100 * Math.Min(1, (int位置 + 3) / 3)
+        Dim int左 As Integer = CInt(&HFFFF * sin音量 * Math.Min(1, 2 * (1 - sin右)))
+        Dim int右 As Integer = CInt(&HFFFF * sin音量 * Math.Min(1, 2 * sin右))
+        waveOutSetVolume(0, (int右 << 16) Or int左)
+    End Sub
+
+    'スリープ処理：指定ミリ秒待つ
+    '
+    Public Sub W990_スリープ処理(ByVal intミリ秒 As Integer)
+        System.Threading.Thread.Sleep(intミリ秒)
     End Sub
 
 End Module

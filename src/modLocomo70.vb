@@ -631,8 +631,8 @@ Partial Module modLocomo70
     ''' ANSI entry point, so text outside the system code page does not pass through unchanged.
     ''' </summary>
     Public Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" ( _
-   <MarshalAs(UnmanagedType.VBByRefStr)> ByVal lpstrCommand As String _
-   , <MarshalAs(UnmanagedType.VBByRefStr)> ByVal lpstrReturnString As String _
+   <MarshalAs(UnmanagedType.LPStr)> ByVal lpstrCommand As String _
+   , <MarshalAs(UnmanagedType.LPStr)> ByRef lpstrReturnString As String _
   , ByVal uReturnLength As Integer _
   , ByVal hwndCallback As Integer) _
   As Integer
