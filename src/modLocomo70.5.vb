@@ -1710,19 +1710,19 @@ Partial Module modLocomo70
 
                         Case 1
                             iii = r.Next(Int(pubintスクリーン幅 * 0.5), Int(pubintスクリーン幅 * 0.9))
-                            frmTrain.pic通路Ａ.Top = frmTrain.pic盛土Ａ.Top
+                            frmTrain.pic通路Ａ.Top = frmTrain.pic盛土０.Top
                             frmTrain.pic通路Ａ.Left = iii
 
                         Case 2
 
                             iii = r.Next(Int(pubintスクリーン幅 * 0.5), Int(pubintスクリーン幅 * 0.9))
-                            frmTrain.pic通路Ｂ.Top = frmTrain.pic盛土Ａ.Top
+                            frmTrain.pic通路Ｂ.Top = frmTrain.pic盛土０.Top
                             frmTrain.pic通路Ｂ.Left = iii
 
                         Case 3
 
                             iii = r.Next(Int(pubintスクリーン幅 * 0.5), Int(pubintスクリーン幅 * 0.9))
-                            frmTrain.pic通路Ｃ.Top = frmTrain.pic盛土Ａ.Top
+                            frmTrain.pic通路Ｃ.Top = frmTrain.pic盛土０.Top
                             frmTrain.pic通路Ｃ.Left = iii
                     End Select
 

@@ -1,0 +1,65 @@
+Imports System.Threading
+
+''' <summary>
+''' Starts the program once, as its Main does (My.Application.Run, main form frmOpening), on a
+''' UI thread of its own, and runs test code on that thread, where the default form instances live.
+''' </summary>
+Friend Module App
+
+    Private ReadOnly objLock As New Object
+    Private thdUi As Thread
+    Friend ReadOnly Errors As New List(Of Exception)
+
+    ''' <summary>The program's default form instances (My.Forms), read on the UI thread.</summary>
+    Friend ReadOnly Property F As Locomo70.My.MyProject.MyForms
+        Get
+            Return Locomo70.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend Sub Start()
+        SyncLock objLock
+            If thdUi Is Nothing Then
+                File.Delete(Application.StartupPath & pubstr設定Ｆ名)
+                AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
+                thdUi = New Thread(Sub() Locomo70.My.MyProject.Application.Run(New String() {}))
+                thdUi.SetApartmentState(ApartmentState.STA)
+                thdUi.IsBackground = True
+                thdUi.Start()
+            End If
+        End SyncLock
+        WaitFor(Function() F.frmTrain.Visible AndAlso pubstrTSW_列車運行 = "on", 30)
+    End Sub
+
+    ''' <summary>Runs code on the UI thread and hands back its result.</summary>
+    Friend Function Ui(Of T)(fn As Func(Of T)) As T
+        Do While Application.OpenForms.Count = 0
+            Thread.Sleep(50)
+        Loop
+        Return CType(Application.OpenForms(0).Invoke(fn), T)
+    End Function
+
+    Friend Sub Ui(act As Action)
+        Ui(Function()
+               act()
+               Return True
+           End Function)
+    End Sub
+
+    ''' <summary>Waits, while the program's timers run, until the condition holds on the UI thread.</summary>
+    Friend Sub WaitFor(cond As Func(Of Boolean), seconds As Integer)
+        Dim dtmEnd As Date = Now.AddSeconds(seconds)
+        Do Until Ui(cond)
+            If Now > dtmEnd Then Throw New TimeoutException("condition not met in " & seconds & " s")
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>The stand-in's answer to an MCI status query.</summary>
+    Friend Function McStatus(strAlias As String, strItem As String) As String
+        Dim strReply As String = Space(128)
+        mciSendString("status " & strAlias & " " & strItem, strReply, 128, 0)
+        Return strReply.Trim()
+    End Function
+
+End Module
