@@ -17,12 +17,15 @@ Friend Module App
         End Get
     End Property
 
+    ''' <summary>Starts the program, or starts it again after it has quit.</summary>
     Friend Sub Start()
         SyncLock objLock
             If thdUi Is Nothing Then
                 File.Delete(Application.StartupPath & pubstr設定Ｆ名)
                 AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
-                thdUi = New Thread(Sub() Locomo70.My.MyProject.Application.Run(New String() {}))
+            End If
+            If thdUi Is Nothing OrElse Not thdUi.IsAlive Then
+                thdUi = New Thread(Sub() Call New Locomo70.My.MyApplication().Run(New String() {}))
                 thdUi.SetApartmentState(ApartmentState.STA)
                 thdUi.IsBackground = True
                 thdUi.Start()
@@ -53,6 +56,28 @@ Friend Module App
             If Now > dtmEnd Then Throw New TimeoutException("condition not met in " & seconds & " s")
             Thread.Sleep(100)
         Loop
+    End Sub
+
+    ''' <summary>Answers the next message box that the program shows, as a user would.</summary>
+    Friend Sub Answer(result As DialogResult)
+        Dim thd As New Thread(
+            Sub()
+                Dim dtmEnd As Date = Now.AddSeconds(30)
+                Do While Now < dtmEnd
+                    Try
+                        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            If frm.GetType().Name = "MessageBoxForm" AndAlso frm.Visible Then
+                                frm.BeginInvoke(Sub() frm.DialogResult = result)
+                                Return
+                            End If
+                        Next
+                    Catch ex As InvalidOperationException
+                    End Try
+                    Thread.Sleep(100)
+                Loop
+            End Sub)
+        thd.IsBackground = True
+        thd.Start()
     End Sub
 
     ''' <summary>The stand-in's answer to an MCI status query.</summary>
