@@ -349,6 +349,8 @@ Partial Public Class frmRemoCon
                 pubsin運行速度_走行old = CSng(-1)
                 W820_列車走行音タイマー制御("on")
             End If
+
+            W920_設定ファイル出力処理()
         End If
 
         Select Case str新方法

@@ -18,7 +18,8 @@ Friend Module App
     End Property
 
     ''' <summary>Starts the program, or starts it again after it has quit.</summary>
-    Friend Sub Start()
+    Friend Sub Start(<Runtime.CompilerServices.CallerMemberName> Optional strTest As String = "")
+        Console.WriteLine(Now.ToString("HH:mm:ss ") & strTest)
         SyncLock objLock
             If thdUi Is Nothing Then
                 File.Delete(Application.StartupPath & pubstr設定Ｆ名)
@@ -57,6 +58,33 @@ Friend Module App
             Thread.Sleep(100)
         Loop
     End Sub
+
+    ''' <summary>Waits until the train runs at speed step 5 with no acceleration or deceleration going on.</summary>
+    Friend Sub Steady()
+        Dim fnSteady As Func(Of Boolean) = Function() pubstrTSW_列車運行 = "on" AndAlso pubsin運行速度 > 0 AndAlso
+                    Not F.frmRemoCon.tim加速処理.Enabled AndAlso Not F.frmRemoCon.tim減速処理.Enabled
+        WaitFor(fnSteady, 90)
+        If pubint表示速度ボタン <> 5 Then
+            Ui(Sub() F.frmRemoCon.cmd05速.PerformClick())
+            WaitFor(fnSteady, 90)
+        End If
+    End Sub
+
+    ''' <summary>Waits until the program has quit.</summary>
+    Friend Sub WaitForQuit()
+        Assert.True(thdUi.Join(30000))
+    End Sub
+
+    ''' <summary>Raises a mouse event (Down, Move or Up) on a control, as the mouse does.</summary>
+    Friend Sub Mouse(ctl As Control, strEvent As String, x As Integer, y As Integer)
+        GetType(Control).GetMethod("OnMouse" & strEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(ctl, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+    End Sub
+
+    ''' <summary>The settings file as the program last wrote it.</summary>
+    Friend Function Settings() As String()
+        Return File.ReadAllLines(Application.StartupPath & pubstr設定Ｆ名)
+    End Function
 
     ''' <summary>Answers the next message box that the program shows, as a user would.</summary>
     Friend Sub Answer(result As DialogResult)
