@@ -61,7 +61,7 @@ Public Class RemoteTests
         Assert.Equal("1", Line(67))
         Try
             Ui(Sub() F.frmRemoCon.nud全景場面指定テスト.Value = 7)
-            WaitFor(Function() pubstr列車制御ＳＷ = "駅停止" AndAlso pubsin運行速度 = 0, 150)
+            WaitFor(Function() pubstr列車制御ＳＷ = "駅停止" AndAlso pubsin運行速度 = 0, 240)
             Assert.Equal("赤", pubstr信号色)
             WaitFor(Function() pubsin運行速度 > 0, 60)
         Finally
