@@ -9,7 +9,7 @@ Public Class RunTests
         Dim lng先頭 As Long = publng列車先頭位置
         WaitFor(Function() pubint全景場面番目 <> int場面, 120)
         Assert.NotEqual(lng先頭, publng列車先頭位置)
-        Assert.Equal(CInt(publng列車先頭位置), Ui(Function() F.frmTrain.picＳＬポッポ.Left))
+        Assert.True(Ui(Function() F.frmTrain.picＳＬポッポ.Left = publng列車先頭位置))
         Assert.Empty(Errors)
     End Sub
 
