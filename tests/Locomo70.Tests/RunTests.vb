@@ -2,6 +2,13 @@
 <Collection("app")>
 Public Class RunTests
 
+    ''' <summary>Opens the formation editor from the remote panel's 車両編成 button while the train runs.</summary>
+    Private Shared Sub OpenEditor()
+        Steady()
+        Ui(Sub() F.frmRemoCon.cmd車両編成.PerformClick())
+        WaitFor(Function() F.frmSyaryoHensei.Visible, 10)
+    End Sub
+
     <Fact>
     Public Sub TheRun_MovesTheTrainAndTurnsTheScenes()
         App.Start()
@@ -16,9 +23,7 @@ Public Class RunTests
     <Fact>
     Public Sub Editor_RebuildsTheTrain_SavesIt_AndTheTrainLeavesTheDepot()
         App.Start()
-        Steady()
-        Ui(Sub() F.frmRemoCon.cmd車両編成.PerformClick())
-        WaitFor(Function() F.frmSyaryoHensei.Visible, 10)
+        OpenEditor()
         Assert.Equal("2nd", pubstrＳＷ車両編成画面)
         Assert.Equal("pause", pubstrTSW_列車運行)
 
@@ -44,9 +49,7 @@ Public Class RunTests
     <Fact>
     Public Sub Editor_KeepsItsLimits_ClearsInBulk_AndCancelResumes()
         App.Start()
-        Steady()
-        Ui(Sub() F.frmRemoCon.cmd車両編成.PerformClick())
-        WaitFor(Function() F.frmSyaryoHensei.Visible, 10)
+        OpenEditor()
         Ui(Sub()
                Dim frm As frmSyaryoHensei = F.frmSyaryoHensei
                frm.rad機関車牽引編成.Checked = True
