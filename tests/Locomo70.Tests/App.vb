@@ -25,6 +25,13 @@ Friend Module App
                 File.Delete(Application.StartupPath & pubstr設定Ｆ名)
                 AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
             End If
+            If thdUi IsNot Nothing AndAlso Not thdUi.IsAlive Then
+                ' A restart begins from the module's first values, as a new process does.
+                For Each fld In GetType(modLocomo70).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+                    If Not fld.IsLiteral Then fld.SetValue(Nothing, If(fld.FieldType.IsValueType, Activator.CreateInstance(fld.FieldType), Nothing))
+                Next
+                GetType(modLocomo70).TypeInitializer.Invoke(Nothing, Nothing)
+            End If
             If thdUi Is Nothing OrElse Not thdUi.IsAlive Then
                 thdUi = New Thread(Sub() Call New Locomo70.My.MyApplication().Run(New String() {}))
                 thdUi.SetApartmentState(ApartmentState.STA)
@@ -54,10 +61,16 @@ Friend Module App
     Friend Sub WaitFor(cond As Func(Of Boolean), seconds As Integer)
         Dim dtmEnd As Date = Now.AddSeconds(seconds)
         Do Until Ui(cond)
-            If Now > dtmEnd Then Throw New TimeoutException("condition not met in " & seconds & " s")
+            If Now > dtmEnd Then Throw New TimeoutException("condition not met in " & seconds & " s; the run: " & Ui(Function() RunState()))
             Thread.Sleep(100)
         Loop
     End Sub
+
+    ''' <summary>The run's state, told when a wait fails.</summary>
+    Private Function RunState() As String
+        Return String.Join(" ", pubstrTSW_列車運行, pubsin運行速度, pubstrTSW_加速処理, pubstrTSW_減速処理, pubstr列車制御ＳＷ, pubstr信号色,
+                           pubint全景場面番目, pubint全景場面子番, publng列車先頭位置, pubstr車両編成状況)
+    End Function
 
     ''' <summary>Waits until the train runs at speed step 5 with no acceleration or deceleration going on.</summary>
     Friend Sub Steady()

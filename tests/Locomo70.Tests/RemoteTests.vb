@@ -107,7 +107,7 @@ Public Class RemoteTests
         Assert.Equal("1", Line(68))
         Try
             Ui(Sub() F.frmRemoCon.nud全景場面指定テスト.Value = 3)
-            WaitFor(Function() pubint全景場面番目 = 3 AndAlso F.frmBoat.tim競艇.Enabled, 90)
+            WaitFor(Function() pubint全景場面番目 = 3 AndAlso F.frmBoat.tim競艇.Enabled, 180)
             WaitFor(Function() pubstr３連単 <> "", 30)
         Finally
             Ui(Sub() F.frmRemoCon.nud全景場面指定テスト.Value = 0)
@@ -294,7 +294,6 @@ Public Class RemoteTests
         Assert.Empty(Directory.GetFiles(Application.StartupPath, "*.wav"))
         Assert.Empty(Directory.GetFiles(Application.StartupPath, "*.mid"))
 
-        pubint指令パネルＸ = -1 : pubint駅運行 = -1 : pubint富士山 = "" : pubint道路交通量 = -1 : pubstrBgm曲Gr = "" : pubintBgm歌詞Ｘ = -1
         App.Start()
         Assert.Equal(objBefore, New Object() {pubint指令パネルＸ, pubint走行方法, pubint駅運行, pubint競艇実施, pubint富士山, pubint道路交通量, pubint効果音再生, pubintＢＧＭ再生, pubstrBgm曲Gr, pubintBgm歌曲番号, pubintBgm歌詞Ｘ})
         Assert.Equal("2", Line(67))

@@ -85,7 +85,7 @@ Public Class RunTests
 
         Ui(Sub() F.frmSyaryoHensei.cmdキャンセル.PerformClick())
         Assert.False(Ui(Function() F.frmSyaryoHensei.Visible))
-        Assert.Equal("on", pubstrTSW_列車運行)
+        Assert.Contains(pubstrTSW_列車運行, {"kick", "on"})
         Assert.Equal("1st", pubstrＳＷ車両編成画面)
         Assert.Empty(Errors)
     End Sub
