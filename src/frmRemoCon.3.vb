@@ -291,7 +291,7 @@ Partial Public Class frmRemoCon
             W840_列車踏切音タイマー制御("off")
             W810_列車運行タイマー制御("off")
 
-            W590_リモコンボタン凸処理("", 0)
+            W590_リモコンボタン凸処理("走行方法", 0)
 
             ''＜旧走行方法＞の状態を整理
             pubint旧線路表示 = pubint走行方法           'int旧方法
@@ -394,7 +394,7 @@ Partial Public Class frmRemoCon
             Select Case pubint競艇実施
                 Case 1          'on
                     pubint競艇実施 = 0          'off
-                    W590_リモコンボタン凸処理("", 0)
+                    W590_リモコンボタン凸処理("競艇", 0)
 
                 Case 0          'off
                     pubint競艇実施 = 1          'on
@@ -474,7 +474,7 @@ Partial Public Class frmRemoCon
             Exit Sub
         End If
 
-        W590_リモコンボタン凸処理("", 0)
+        W590_リモコンボタン凸処理("富士山", 0)
 
         pubint富士山 = CStr(int富士山)
         Select Case int富士山

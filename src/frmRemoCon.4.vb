@@ -73,7 +73,7 @@ Partial Public Class frmRemoCon
             pubstr旧青信号速度 = pubsin運行速度
         End If
 
-        W590_リモコンボタン凸処理("", 0)
+        W590_リモコンボタン凸処理("列車信号", 0)
         frmTrain.pic信号機_黄.BringToFront()
         pubstr信号色 = "黄"
 
@@ -100,7 +100,7 @@ Partial Public Class frmRemoCon
             pubstr旧青信号速度 = pubsin運行速度
         End If
 
-        W590_リモコンボタン凸処理("", 0)
+        W590_リモコンボタン凸処理("列車信号", 0)
         frmTrain.pic信号機_赤.BringToFront()
         pubstr信号色 = "赤"
 
@@ -130,7 +130,7 @@ Partial Public Class frmRemoCon
 
         cmd黄信号.Enabled = True
 
-        W590_リモコンボタン凸処理("", 0)
+        W590_リモコンボタン凸処理("列車信号", 0)
         cmd黄信号.Top = pubintリモコン３行
         frmTrain.pic信号機_青.BringToFront()
         pubstr信号色 = "青"

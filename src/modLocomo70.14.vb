@@ -863,7 +863,7 @@ Partial Module modLocomo70
         W770_速度表示設定処理()
 
         '/* 初期化処理 */
-        W590_リモコンボタン凸処理("", 0)
+        W590_リモコンボタン凸処理("列車信号", 0)
 
         frmTrain.pic信号機_青.BringToFront()
         pubstr信号色 = "青"

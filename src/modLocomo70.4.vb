@@ -19,7 +19,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 31
                 Case pubint機関車停車位置_250 + 450 To pubint機関車停車位置_250 + 499
                     If pubsin運行速度 > 4 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 4
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -30,7 +30,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 24
                 Case pubint機関車停車位置_250 + 400 To pubint機関車停車位置_250 + 449
                     If pubsin運行速度 > 3.5 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 3.5
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -41,7 +41,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 18
                 Case pubint機関車停車位置_250 + 350 To pubint機関車停車位置_250 + 399
                     If pubsin運行速度 > 3 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 3
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -52,7 +52,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 13
                 Case pubint機関車停車位置_250 + 300 To pubint機関車停車位置_250 + 349
                     If pubsin運行速度 > 2.5 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 2.5
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -63,7 +63,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 9
                 Case pubint機関車停車位置_250 + 250 To pubint機関車停車位置_250 + 299
                     If pubsin運行速度 > 2 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 2
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -74,7 +74,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 6
                 Case pubint機関車停車位置_250 + 200 To pubint機関車停車位置_250 + 249
                     If pubsin運行速度 > 1.5 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 1.5
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -85,7 +85,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 4
                 Case pubint機関車停車位置_250 + 150 To pubint機関車停車位置_250 + 199
                     If pubsin運行速度 > 1 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 1
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -104,7 +104,7 @@ Partial Module modLocomo70
                         W840_列車踏切音タイマー制御("on")
                     End If
                     If pubsin運行速度 > 0.75 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 0.75
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -115,7 +115,7 @@ Partial Module modLocomo70
                     frmHumikiriCar.pic自動車.Top = 2
                 Case pubint機関車停車位置_250 + 50 To pubint機関車停車位置_250 + 99
                     If pubsin運行速度 > 0.5 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 0.5
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -125,7 +125,7 @@ Partial Module modLocomo70
                     End If
                 Case pubint機関車停車位置_250 + 25 To pubint機関車停車位置_250 + 49
                     If pubsin運行速度 > 0.25 Then
-                        W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                        W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                         pubsin運行速度 = 0.25
                         W600_リモコンボタン凹処理("運行速度")
                     End If
@@ -139,7 +139,7 @@ Partial Module modLocomo70
                         pubsin列車走行タイマ単位回転 = pubsin回転係数 * 1
                     End If
                 Case 200 To pubint機関車停車位置_250 - 1
-                    W590_リモコンボタン凸処理("", pubint表示速度ボタン)
+                    W590_リモコンボタン凸処理("運行速度", pubint表示速度ボタン)
                     pubsin運行速度 = 0
                     W810_列車運行タイマー制御("off")
                     W690_ＭＳＧ_Ｑｉｎｇ処理("指差喚呼", "停車！", "茶", "B")
@@ -172,7 +172,7 @@ Partial Module modLocomo70
                             P221_踏切表示閉鎖処理()
                         End If
                     End If
-                    W590_リモコンボタン凸処理("", 0)
+                    W590_リモコンボタン凸処理("列車信号", 0)
                     frmTrain.pic信号機_青.BringToFront()
                     frmTrain.pic信号機_青.Refresh()
                     pubstr信号色 = "青"

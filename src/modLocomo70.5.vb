@@ -974,7 +974,7 @@ Partial Module modLocomo70
                                                 If pubstr信号色 = "青" Then
 
                                                     Call W550_加減速処理(Int(pubsin運行速度 * 0.7))
-                                                    Call W590_リモコンボタン凸処理("", 0)
+                                                    Call W590_リモコンボタン凸処理("列車信号", 0)
                                                     frmTrain.pic信号機_黄.BringToFront()
 
                                                     pubstr信号色 = "黄"
@@ -989,7 +989,7 @@ Partial Module modLocomo70
 
                                             If pubstr信号色 = "青" Then
                                                 Call W550_加減速処理(Int(pubsin運行速度 * 0.7))
-                                                Call W590_リモコンボタン凸処理("", 0)
+                                                Call W590_リモコンボタン凸処理("列車信号", 0)
                                                 frmTrain.pic信号機_黄.BringToFront()
                                                 pubstr信号色 = "黄"
                                                 Call W600_リモコンボタン凹処理("列車信号")
@@ -1613,7 +1613,7 @@ Partial Module modLocomo70
 
                                 pubstr列車制御ＳＷ = "駅停止"
 
-                                Call W590_リモコンボタン凸処理("", 0) '20131112 速度表示を０に
+                                Call W590_リモコンボタン凸処理("列車信号", 0) '20131112 速度表示を０に
                                 frmTrain.pic信号機_赤.BringToFront()
                                 pubstr信号色 = "赤"
 

@@ -38,6 +38,52 @@ Public Class RemoteTests
         Assert.Empty(Errors)
     End Sub
 
+    ''' <summary>The buttons of a group that show pressed (2 px below the row).</summary>
+    Private Shared Function Pressed(intRow As Integer, ParamArray strNames() As String) As String
+        Return Ui(Function() String.Join(" ", strNames.Where(Function(s) F.frmRemoCon.Controls.Find(s, True)(0).Top = intRow + 2)))
+    End Function
+
+    ''' <summary>Whether a button shows raised: at the row, in SaddleBrown where bColour.</summary>
+    Private Shared Function Raised(intRow As Integer, bColour As Boolean, strName As String) As Boolean
+        Return Ui(Function()
+                      Dim btn As Control = F.frmRemoCon.Controls.Find(strName, True)(0)
+                      Return btn.Top = intRow AndAlso (Not bColour OrElse btn.ForeColor = Color.SaddleBrown)
+                  End Function)
+    End Function
+
+    <Fact>
+    Public Sub GroupButtons_ThePreviousChoiceIsRaised_OnlyTheNewOneIsPressed()
+        App.Start()
+        Dim strMethods() As String = {"cmd0空中走行", "cmd1レール走行", "cmd2バラスト走行", "cmd3全景走行"}
+        For Each intMethod As Integer In {If(pubint走行方法 = 1, 2, 1), 3}
+            Steady()
+            Dim intOld As Integer = pubint走行方法
+            Click(Function(r) CType(r.Controls.Find(strMethods(intMethod), True)(0), Button))
+            Assert.Equal(strMethods(intMethod), Pressed(pubintリモコン１行, strMethods))
+            Assert.True(Raised(pubintリモコン１行, True, strMethods(intOld)))
+            WaitFor(Function() pubstrTSW_列車運行 = "on" AndAlso publng列車先頭位置 < pubintスクリーン幅, 30)
+        Next
+
+        Dim strFuji() As String = {"cmd0富士山無景", "cmd1富士山近景", "cmd2富士山中景", "cmd3富士山遠景"}
+        Dim intFuji As Integer = If(pubint富士山 = 2, 1, 2)
+        Dim strOldFuji As String = strFuji(pubint富士山)
+        Click(Function(r) CType(r.Controls.Find(strFuji(intFuji), True)(0), Button))
+        Assert.Equal(strFuji(intFuji), Pressed(pubintリモコン３行, strFuji))
+        Assert.True(Raised(pubintリモコン３行, True, strOldFuji))
+
+        ' The signal buttons keep their own colours.
+        Dim strSignals() As String = {"cmd青信号", "cmd黄信号", "cmd赤信号"}
+        Steady()
+        Click(Function(r) r.cmd黄信号)
+        Assert.Equal("cmd黄信号", Pressed(pubintリモコン３行, strSignals))
+        Assert.True(Raised(pubintリモコン３行, False, "cmd青信号"))
+        WaitFor(Function() F.frmRemoCon.cmd青信号.Enabled, 60)
+        Click(Function(r) r.cmd青信号)
+        Assert.Equal("cmd青信号", Pressed(pubintリモコン３行, strSignals))
+        Assert.True(Raised(pubintリモコン３行, False, "cmd黄信号"))
+        Assert.Empty(Errors)
+    End Sub
+
     <Fact>
     Public Sub Speed_RampsToTheChosenStep_AndTheSameStepChangesNothing()
         App.Start()
