@@ -38,15 +38,18 @@ Public Class RemoteTests
         Assert.Empty(Errors)
     End Sub
 
-    ''' <summary>The buttons of a group that show pressed (2 px below the row).</summary>
-    Private Shared Function Pressed(intRow As Integer, ParamArray strNames() As String) As String
-        Return Ui(Function() String.Join(" ", strNames.Where(Function(s) F.frmRemoCon.Controls.Find(s, True)(0).Top = intRow + 2)))
+    ''' <summary>The places in a group of the buttons that show pressed (2 px below the row).</summary>
+    Private Shared Function Pressed(intRow As Integer, fnGroup As Func(Of frmRemoCon, Button())) As String
+        Return Ui(Function()
+                      Dim btns() As Button = fnGroup(F.frmRemoCon)
+                      Return String.Join(" ", Enumerable.Range(0, btns.Length).Where(Function(i) btns(i).Top = intRow + 2))
+                  End Function)
     End Function
 
     ''' <summary>Whether a button shows raised: at the row, in SaddleBrown where bColour.</summary>
-    Private Shared Function Raised(intRow As Integer, bColour As Boolean, strName As String) As Boolean
+    Private Shared Function Raised(intRow As Integer, bColour As Boolean, fn As Func(Of frmRemoCon, Button)) As Boolean
         Return Ui(Function()
-                      Dim btn As Control = F.frmRemoCon.Controls.Find(strName, True)(0)
+                      Dim btn As Button = fn(F.frmRemoCon)
                       Return btn.Top = intRow AndAlso (Not bColour OrElse btn.ForeColor = Color.SaddleBrown)
                   End Function)
     End Function
@@ -54,33 +57,32 @@ Public Class RemoteTests
     <Fact>
     Public Sub GroupButtons_ThePreviousChoiceIsRaised_OnlyTheNewOneIsPressed()
         App.Start()
-        Dim strMethods() As String = {"cmd0空中走行", "cmd1レール走行", "cmd2バラスト走行", "cmd3全景走行"}
+        ' cmd走行方法 holds the travel methods from 3 (全景) down to 0 (空中).
         For Each intMethod As Integer In {If(pubint走行方法 = 1, 2, 1), 3}
             Steady()
             Dim intOld As Integer = pubint走行方法
-            Click(Function(r) CType(r.Controls.Find(strMethods(intMethod), True)(0), Button))
-            Assert.Equal(strMethods(intMethod), Pressed(pubintリモコン１行, strMethods))
-            Assert.True(Raised(pubintリモコン１行, True, strMethods(intOld)))
+            Click(Function(r) r.cmd走行方法(3 - intMethod))
+            Assert.Equal(CStr(3 - intMethod), Pressed(pubintリモコン１行, Function(r) r.cmd走行方法))
+            Assert.True(Raised(pubintリモコン１行, True, Function(r) r.cmd走行方法(3 - intOld)))
             WaitFor(Function() pubstrTSW_列車運行 = "on" AndAlso publng列車先頭位置 < pubintスクリーン幅, 30)
         Next
 
-        Dim strFuji() As String = {"cmd0富士山無景", "cmd1富士山近景", "cmd2富士山中景", "cmd3富士山遠景"}
         Dim intFuji As Integer = If(pubint富士山 = 2, 1, 2)
-        Dim strOldFuji As String = strFuji(pubint富士山)
-        Click(Function(r) CType(r.Controls.Find(strFuji(intFuji), True)(0), Button))
-        Assert.Equal(strFuji(intFuji), Pressed(pubintリモコン３行, strFuji))
-        Assert.True(Raised(pubintリモコン３行, True, strOldFuji))
+        Dim intOldFuji As Integer = pubint富士山
+        Click(Function(r) r.cmd富士山(intFuji))
+        Assert.Equal(CStr(intFuji), Pressed(pubintリモコン３行, Function(r) r.cmd富士山))
+        Assert.True(Raised(pubintリモコン３行, True, Function(r) r.cmd富士山(intOldFuji)))
 
         ' The signal buttons keep their own colours.
-        Dim strSignals() As String = {"cmd青信号", "cmd黄信号", "cmd赤信号"}
+        Dim fnSignals As Func(Of frmRemoCon, Button()) = Function(r) {r.cmd青信号, r.cmd黄信号, r.cmd赤信号}
         Steady()
         Click(Function(r) r.cmd黄信号)
-        Assert.Equal("cmd黄信号", Pressed(pubintリモコン３行, strSignals))
-        Assert.True(Raised(pubintリモコン３行, False, "cmd青信号"))
+        Assert.Equal("1", Pressed(pubintリモコン３行, fnSignals))
+        Assert.True(Raised(pubintリモコン３行, False, Function(r) r.cmd青信号))
         WaitFor(Function() F.frmRemoCon.cmd青信号.Enabled, 60)
         Click(Function(r) r.cmd青信号)
-        Assert.Equal("cmd青信号", Pressed(pubintリモコン３行, strSignals))
-        Assert.True(Raised(pubintリモコン３行, False, "cmd黄信号"))
+        Assert.Equal("0", Pressed(pubintリモコン３行, fnSignals))
+        Assert.True(Raised(pubintリモコン３行, False, Function(r) r.cmd黄信号))
         Assert.Empty(Errors)
     End Sub
 
