@@ -2,6 +2,12 @@ Public Class frmBGM
 
     Public rtbBGM() As RichTextBox
 
+    ' The cursors are built once and reused; the icons are kept so their handles stay valid.
+    Private ico手ぱー As Icon
+    Private ico手ぐー As Icon
+    Private cur手ぱー As Cursor
+    Private cur手ぐー As Cursor
+
     Public Sub New()
         InitializeComponent()
         ' AddHandler has to come after InitializeComponent, because rtbBGM00 is still Nothing
@@ -191,9 +197,17 @@ Public Class frmBGM
 
     Private Sub rtbBGM00_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rtbBGM00.MouseMove
 
-        Cursor.Current = New Cursor(My.Resources.手ぱー03.Handle)
+        If cur手ぱー Is Nothing Then
+            ico手ぱー = My.Resources.手ぱー03
+            cur手ぱー = New Cursor(ico手ぱー.Handle)
+        End If
+        Cursor.Current = cur手ぱー
         If (e.Button And MouseButtons.Left) = MouseButtons.Left Then
-            Cursor.Current = New Cursor(My.Resources.手ぐー03.Handle)
+            If cur手ぐー Is Nothing Then
+                ico手ぐー = My.Resources.手ぐー03
+                cur手ぐー = New Cursor(ico手ぐー.Handle)
+            End If
+            Cursor.Current = cur手ぐー
             ' The form moves by the mouse's offset from pubpoi_MousePoint. With
             ' pubpoi_MousePoint.X = 100 and e.X = 112, Left grows by 12.
             Me.Location = New Point((Me.Location.X + e.X - pubpoi_MousePoint.X), (Me.Location.Y + e.Y - pubpoi_MousePoint.Y))
