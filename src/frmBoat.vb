@@ -57,6 +57,7 @@ Public Class frmBoat
     Private Sub tim競艇_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim競艇.Tick
         Dim w1 As Integer, w As Integer, w_temp As Integer, w_差 As Integer, w_OK As Integer
         Dim str_OK As String
+        Dim pic_temp As PictureBox
         ' Adding the counter to TickCount gives each tick's Random a different seed even when
         ' TickCount has not advanced.
         Dim rnd As New Random(Environment.TickCount + pubint種用連番)
@@ -83,6 +84,15 @@ Public Class frmBoat
                 w_temp = pubint走行号艇(w)
                 pubint走行号艇(w) = pubint走行号艇(w + 1)
                 pubint走行号艇(w + 1) = w_temp
+                pic_temp = pic走行号艇上(w)
+                pic走行号艇上(w) = pic走行号艇上(w + 1)
+                pic走行号艇上(w + 1) = pic_temp
+                pic_temp = pic走行号艇下(w)
+                pic走行号艇下(w) = pic走行号艇下(w + 1)
+                pic走行号艇下(w + 1) = pic_temp
+                pic_temp = pic走行航跡(w)
+                pic走行航跡(w) = pic走行航跡(w + 1)
+                pic走行航跡(w + 1) = pic_temp
                 ' BringToFront from 6 down to 1 leaves slot 1 on top.
                 For w1 = 6 To 1 Step -1
                     pic走行号艇上(w1).BringToFront()
@@ -101,9 +111,9 @@ Public Class frmBoat
                 W540_フォームＺ位置設定処理()
 
                 For w = 6 To 0 Step -1
-                    pic走行号艇上(pubint走行号艇(w)).BringToFront()
-                    pic走行号艇下(pubint走行号艇(w)).BringToFront()
-                    pic走行航跡(pubint走行号艇(w)).BringToFront()
+                    pic走行号艇上(w).BringToFront()
+                    pic走行号艇下(w).BringToFront()
+                    pic走行航跡(w).BringToFront()
                 Next
                 w_temp = pic走行号艇上(1).Left + pubintスクリーン幅
                 For w = 1 To 6

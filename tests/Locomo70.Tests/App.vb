@@ -88,6 +88,12 @@ Friend Module App
         Assert.True(thdUi.Join(30000))
     End Sub
 
+    ''' <summary>Ticks a timer once, as its interval does.</summary>
+    Friend Sub Tick(tim As Windows.Forms.Timer)
+        GetType(Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(tim, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Raises a mouse event (Down, Move or Up) on a control, as the mouse does.</summary>
     Friend Sub Mouse(ctl As Control, strEvent As String, x As Integer, y As Integer)
         GetType(Control).GetMethod("OnMouse" & strEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _

@@ -157,6 +157,22 @@ Public Class RemoteTests
             Ui(Sub() F.frmRemoCon.nud全景場面指定テスト.Value = 3)
             WaitFor(Function() pubint全景場面番目 = 3 AndAlso F.frmBoat.tim競艇.Enabled, 180)
             WaitFor(Function() pubstr３連単 <> "", 30)
+            ' A boat that leads the boat ranked above it by more than 15 px takes its place, and
+            ' keeps it on the next tick.
+            Dim intOld() As Integer = Ui(Function()
+                                             Dim frm As frmBoat = F.frmBoat
+                                             Dim intRank() As Integer = CType(pubint走行号艇.Clone(), Integer())
+                                             frm.tim競艇.Enabled = False
+                                             For w = 1 To 6
+                                                 frm.pic走行号艇下(w).Left = If(w = 2, 990, 1000 + 30 * w)
+                                                 frm.pic走行号艇上(w).Left = frm.pic走行号艇下(w).Left + 35
+                                             Next
+                                             Tick(frm.tim競艇)
+                                             Tick(frm.tim競艇)
+                                             frm.tim競艇.Enabled = True
+                                             Return intRank
+                                         End Function)
+            Assert.Equal({intOld(2), intOld(1), intOld(3)}, {pubint走行号艇(1), pubint走行号艇(2), pubint走行号艇(3)})
         Finally
             Ui(Sub() F.frmRemoCon.nud全景場面指定テスト.Value = 0)
         End Try
