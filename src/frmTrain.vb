@@ -243,15 +243,28 @@ Partial Public Class frmTrain
         pubpoi_MousePoint = New Point(e.X, e.Y)
     End Sub
 
+    Private ico手ぱー As Icon
+    Private ico手ぐー As Icon
+    Private cur手ぱー As Cursor
+    Private cur手ぐー As Cursor
+
+    Private Sub P手カーソル準備()
+        If cur手ぱー Is Nothing Then
+            ico手ぱー = My.Resources.手ぱー02 : cur手ぱー = New Cursor(ico手ぱー.Handle)
+            ico手ぐー = My.Resources.手ぐー02 : cur手ぐー = New Cursor(ico手ぐー.Handle)
+        End If
+    End Sub
+
     Private Sub picレールドラッグ_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
         ' The open hand shows on hover, and the closed hand replaces it while the left button is
         ' held.
-        Cursor.Current = New Cursor(My.Resources.手ぱー02.Handle)
+        P手カーソル準備()
+        Cursor.Current = cur手ぱー
 
         ' The bit test still matches when other buttons are held together with the left button.
         If (e.Button And MouseButtons.Left) = MouseButtons.Left Then
-            Cursor.Current = New Cursor(My.Resources.手ぐー02.Handle)
+            Cursor.Current = cur手ぐー
             ' X is pinned to 0, so dragging moves the form only up or down. e.Y is relative to the
             ' sender, so pubpoi_MousePoint.Y must hold the grab offset in the same coordinates.
             ' For example, a grab at 10 and a current position of 25 move the form down 15.
@@ -292,10 +305,11 @@ Partial Public Class frmTrain
 
     Private Sub pic隧道ＡＣ６２正面_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic隧道出口機関車正面.MouseMove
 
-        Cursor.Current = New Cursor(My.Resources.手ぱー02.Handle)
+        P手カーソル準備()
+        Cursor.Current = cur手ぱー
 
         If (e.Button And MouseButtons.Left) = MouseButtons.Left Then
-            Cursor.Current = New Cursor(My.Resources.手ぐー02.Handle)
+            Cursor.Current = cur手ぐー
             ' This drag path does not call W530 afterwards.
             Me.Location = New Point(0, (Me.Location.Y + e.Y - pubpoi_MousePoint.Y))
         End If
