@@ -15,17 +15,17 @@ Partial Module modLocomo70
         Select Case strＭＣＩオペ
             Case "open_run_sound"
                 '走行音 alias の設定
-                mciSendString("open " & Application.StartupPath & "\SJ.wav alias sound走行蒸気", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SDLX.wav alias sound走行電低", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SDM5.wav alias sound走行電中", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SDH3.wav alias sound走行電高", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SSL.wav alias sound走行新低", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SSM.wav alias sound走行新中", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SSH.wav alias sound走行新高", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\SL.wav alias sound走行リニ", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\TKH.wav alias sound鉄橋標準", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\TKS.wav alias sound鉄橋新幹", Nothing, 0, 0)
-                mciSendString("open " & Application.StartupPath & "\FM.wav alias sound踏切警鐘", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SJ.wav"" alias sound走行蒸気", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SDLX.wav"" alias sound走行電低", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SDM5.wav"" alias sound走行電中", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SDH3.wav"" alias sound走行電高", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SSL.wav"" alias sound走行新低", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SSM.wav"" alias sound走行新中", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SSH.wav"" alias sound走行新高", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\SL.wav"" alias sound走行リニ", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\TKH.wav"" alias sound鉄橋標準", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\TKS.wav"" alias sound鉄橋新幹", Nothing, 0, 0)
+                mciSendString("open """ & Application.StartupPath & "\FM.wav"" alias sound踏切警鐘", Nothing, 0, 0)
 
             Case "open_bgm_sound"
                 ' BGMの alias の設定
@@ -40,7 +40,7 @@ Partial Module modLocomo70
                     End If
                     ' Opens m01 to m30 as MIDI sequencer aliases. Play, pause, stop, volume and
                     ' close must build the alias the same way.
-                    mciSendString("open " & Application.StartupPath & "\" & strBgm楽曲名 & ".mid type sequencer alias sound" & strBgm楽曲名, Nothing, 0, 0)
+                    mciSendString("open """ & Application.StartupPath & "\" & strBgm楽曲名 & ".mid"" type sequencer alias sound" & strBgm楽曲名, Nothing, 0, 0)
                 Next i
 
             Case "play_bgm_sound"   'BGM再生
