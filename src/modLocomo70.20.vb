@@ -641,5 +641,7 @@ Partial Module modLocomo70
 
         End Select
 
+        If g1 IsNot Nothing Then g1.Dispose()
+
     End Sub
 End Module
