@@ -159,6 +159,8 @@ Partial Module modLocomo70
                 pubstrTSW_自動車運行 = "off"
             Case Else
                 MsgBox("W850-Error", MsgBoxStyle.Information, "Locomo70")
+                frmRoadR.tim車右運行.Enabled = False
+                frmRoadL.tim車左運行.Enabled = False
                 pubstrTSW_自動車運行 = "off"
         End Select
     End Sub
