@@ -176,7 +176,7 @@ Partial Module modLocomo70
                         Case 0
                             '先頭車両編成処理
                             Dim fi7 As System.Drawing.Image = frmTrain.picSL00c.Image
-                            Dim fbmp7 As System.Drawing.Bitmap = New System.Drawing.Bitmap(frmTrain.picSL00c.Width, frmTrain.picSL00a.Height)
+                            Dim fbmp7 As System.Drawing.Bitmap = New System.Drawing.Bitmap(frmTrain.picSL00c.Width, frmTrain.picSL00c.Height)
                             Dim fg7 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(fbmp7)
                             fg7.DrawImage(fi7, fi7.Width, 0, -fi7.Width, fi7.Height)
                             fg7.Dispose()
