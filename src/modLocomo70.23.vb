@@ -173,7 +173,8 @@ Module modLocomo70
 
         ' There is no existence check, so a missing file throws FileNotFoundException here, before
         ' any setting changes.
-        Dim SR As New System.IO.StreamReader("" & strFile設定 & "", System.Text.Encoding.Default)
+        Dim SR As New System.IO.StreamReader("" & strFile設定 & "", System.Text.Encoding.GetEncoding("shift_jis"))
+        Try
 
         '++++++
         HStr1 = SR.ReadLine '+++++
@@ -347,7 +348,9 @@ Module modLocomo70
         pubintBgm歌曲番号 = CInt(SR.ReadLine)
         pubintBgm歌詞Ｘ = CInt(SR.ReadLine)
         pubintBgm歌詞Ｙ = CInt(SR.ReadLine)
-        SR.Close()
+        Finally
+            SR.Close()
+        End Try
     End Sub
 
     '設定Fileの書き込み処理
@@ -367,7 +370,7 @@ Module modLocomo70
         If System.IO.File.Exists("" & strFile設定 & "") Then
             Kill("" & strFile設定 & "")
         End If
-        ' Writes in Shift_JIS, while the loader reads with Encoding.Default. Each value goes on
+        ' Writes in Shift_JIS, the same encoding the loader reads with. Each value goes on
         ' its own line, with a marker line before each group. The order and number of lines must
         ' match W910_設定ファイル入力処理 exactly.
         Dim SW As New System.IO.StreamWriter("" & strFile設定 & "", True, System.Text.Encoding.GetEncoding("shift_jis"))
