@@ -122,14 +122,18 @@ Partial Module modLocomo70
             gSteamEngine.Clear(Color.White)
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic蒸気機関車a(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 0, 0, w機関車幅, w機関車高)
+            pubbmpTemp.Dispose()
             'SL001d.bmp
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic機関車部品1a(I).Image)
             ' Drawing order sets the layering: part 1 and then part 2 land over the body. Part 2
             ' is always drawn 44 pixels from the left edge.
             gSteamEngine.DrawImage(pubbmpTemp, 0, pubint機関車部品1_82, w部品1幅, w部品1高)
+            pubbmpTemp.Dispose()
             'SL001a.bmp
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic機関車部品2(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 44, pubint機関車部品2_69, w部品2幅, w部品2高)
+            pubbmpTemp.Dispose()
+            gSteamEngine.Dispose()
             'SL101*.bmp
             frmTrain.pic蒸気機関車a(I).Image = pubbmp_ワーク機関車
 
@@ -141,12 +145,16 @@ Partial Module modLocomo70
             gSteamEngine.Clear(Color.White)
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic蒸気機関車b(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 0, 0, w機関車幅, w機関車高)
+            pubbmpTemp.Dispose()
             'SL001d.bmp
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic機関車部品1a(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 0, pubint機関車部品1_82, w部品1幅, w部品1高)
+            pubbmpTemp.Dispose()
             'SL001a.bmp
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic機関車部品2(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 44, pubint機関車部品2_69, w部品2幅, w部品2高)
+            pubbmpTemp.Dispose()
+            gSteamEngine.Dispose()
             'SL101*.bmp
             frmTrain.pic蒸気機関車b(I).Image = pubbmp_ワーク機関車
 
@@ -157,13 +165,17 @@ Partial Module modLocomo70
             gSteamEngine.Clear(Color.White)
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic蒸気機関車c(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 0, 0, w機関車幅, w機関車高)
+            pubbmpTemp.Dispose()
             'SL001d.bmp
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic機関車部品1c(I).Image)
             ' Colour C uses part 1c instead of part 1a. Part 2 is shared by all three colours.
             gSteamEngine.DrawImage(pubbmpTemp, 0, pubint機関車部品1_82, w部品1幅, w部品1高)
+            pubbmpTemp.Dispose()
             'SL001a.bmp
             pubbmpTemp = New Drawing.Bitmap(frmTrain.pic機関車部品2(I).Image)
             gSteamEngine.DrawImage(pubbmpTemp, 44, pubint機関車部品2_69, w部品2幅, w部品2高)
+            pubbmpTemp.Dispose()
+            gSteamEngine.Dispose()
             'SL101*.bmp
             frmTrain.pic蒸気機関車c(I).Image = pubbmp_ワーク機関車
             '<備考>
