@@ -44,6 +44,7 @@ Partial Module modLocomo70
             ' int機関車幅 is this car's left edge, and intScreenWidth機関車 is the running right edge of
             ' the train.
             int機関車幅 = intScreenWidth機関車
+            Dim bmp前 As Bitmap = pubbmpTemp
             '編集
             Select Case pubstr機関車種類(i)
                 Case "A"
@@ -67,6 +68,7 @@ Partial Module modLocomo70
                     int幅 = frmTrain.picED00.Width
                     intScreenWidth機関車 = int機関車幅 + int幅
             End Select
+            If bmp前 IsNot Nothing AndAlso bmp前 IsNot pubbmpTemp Then bmp前.Dispose()
             ' Each car is drawn at its control width and stretched to 100 pixels high.
             gTrain.DrawImage(pubbmpTemp, CSng(int機関車幅), 0.0F, CSng(int幅), 100.0F)
 
