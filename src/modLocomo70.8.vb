@@ -400,7 +400,7 @@ Partial Module modLocomo70
                             frmSmoke.pic排煙03.Height = 30
                         Case int基準点４ To int基準点１
                             frmSmoke.pic排煙03.Height = int排煙設定長 / int基準距離 * int基準左距離３ + int排気設定長
-                            frmSmoke.pic排煙03.Top = 100 - frmSmoke.pic排煙03.Height
+                            frmSmoke.pic排煙03.Top = 105 - frmSmoke.pic排煙03.Height
                         Case Else '-------------------------３の状態
                             frmSmoke.pic排煙03.Top = 5
                             Call W560_排煙もくもく処理(3)
