@@ -231,10 +231,10 @@ Partial Module modLocomo70
         Dim objRandomタテ高さ As Random
 
         int建物間隔 = 0
-        ' All three generators share one seed, so the width and height draws come from identical
-        ' sequences.
-        objRandomタテ高さ = New Random(Environment.TickCount + pubint種用連番)
-        objRandom幅 = New Random(Environment.TickCount + pubint種用連番)
+        ' The width and height generators take their seeds from the range generator, so their
+        ' draws follow separate sequences.
+        objRandomタテ高さ = New Random(objRandom範囲.Next())
+        objRandom幅 = New Random(objRandom範囲.Next())
 
         For intループ = 1 To 7
             pubint建物対応(intループ) = 0
