@@ -163,7 +163,7 @@ Partial Module modLocomo70
     Public pubint建物収納位置_M300 As Integer = -300
     Public pubintボート収納位置_M300 As Integer = -300
     Public pubintフィギュア収納位置_M30 As Integer = -30
-    Public pubint自動車天井_005 As Integer = 500
+    Public pubint自動車天井_005 As Integer = 5
     Public pubint自動車左端_180 As Integer = 180
     Public pubint通路上部調整_005 As Integer = 5
     Public pubint機関車部品2_69 As Integer = 69
