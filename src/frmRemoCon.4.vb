@@ -380,15 +380,28 @@ Partial Public Class frmRemoCon
         pubpoi_MousePoint = New Point(e.X, e.Y)
     End Sub
 
+    Private ico手ぱー As Icon
+    Private ico手ぐー As Icon
+    Private cur手ぱー As System.Windows.Forms.Cursor
+    Private cur手ぐー As System.Windows.Forms.Cursor
+
+    Private Sub P手カーソル準備()
+        If cur手ぱー Is Nothing Then
+            ico手ぱー = My.Resources.手ぱー03 : cur手ぱー = New System.Windows.Forms.Cursor(ico手ぱー.Handle)
+            ico手ぐー = My.Resources.手ぐー03 : cur手ぐー = New System.Windows.Forms.Cursor(ico手ぐー.Handle)
+        End If
+    End Sub
+
     Private Sub lblドラッグ_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
 
         'マウスカーソル変更
-        System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(My.Resources.手ぱー03.Handle)
+        P手カーソル準備()
+        System.Windows.Forms.Cursor.Current = cur手ぱー
 
         '// マウスボタンが左だけ押されている
         If (e.Button And System.Windows.Forms.MouseButtons.Left) = _
             System.Windows.Forms.MouseButtons.Left Then
-            System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(My.Resources.手ぐー03.Handle)
+            System.Windows.Forms.Cursor.Current = cur手ぐー
 
             '// フォームを移動する
             Me.Location = New System.Drawing.Point( _
@@ -413,12 +426,13 @@ Partial Public Class frmRemoCon
     Private Sub panバードアイ_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles panバードアイ.MouseMove
 
         'マウスカーソル変更
-        System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(My.Resources.手ぱー03.Handle)
+        P手カーソル準備()
+        System.Windows.Forms.Cursor.Current = cur手ぱー
 
         '// マウスボタンが左だけ押されている
         If (e.Button And System.Windows.Forms.MouseButtons.Left) = _
             System.Windows.Forms.MouseButtons.Left Then
-            System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(My.Resources.手ぐー03.Handle)
+            System.Windows.Forms.Cursor.Current = cur手ぐー
 
             '// フォームを移動する
             Me.Location = New System.Drawing.Point( _
@@ -443,12 +457,13 @@ Partial Public Class frmRemoCon
     Private Sub picドラッグ_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
         '■picホイール専用左ボタンドラッグ（lbl、picは頭文字で選択）
         'マウスカーソル変更
-        System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(My.Resources.手ぱー03.Handle)
+        P手カーソル準備()
+        System.Windows.Forms.Cursor.Current = cur手ぱー
 
         '// マウスボタンが左だけ押されている
         If (e.Button And System.Windows.Forms.MouseButtons.Left) = _
             System.Windows.Forms.MouseButtons.Left Then
-            System.Windows.Forms.Cursor.Current = New System.Windows.Forms.Cursor(My.Resources.手ぐー03.Handle)
+            System.Windows.Forms.Cursor.Current = cur手ぐー
 
             '// フォームを移動する
             Me.Location = New System.Drawing.Point( _
