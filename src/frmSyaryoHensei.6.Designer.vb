@@ -1,4 +1,0 @@
-Partial Class frmSyaryoHensei
-    Inherits System.Windows.Forms.Form
-
-End Class

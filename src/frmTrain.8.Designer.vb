@@ -1,4 +1,0 @@
-Partial Class frmTrain
-    Inherits System.Windows.Forms.Form
-
-End Class
