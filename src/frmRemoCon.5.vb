@@ -213,13 +213,13 @@ Partial Public Class frmRemoCon
                     int走行音処理間隔 = tim走行効果音.Interval
                     If int走行音処理間隔 <= 0 Then
                     ElseIf int走行音処理間隔 < 3000 Then
-                        mciSendString("play sound走行電低 from 0", vbNullString, 0, 0)
+                        mciSendString("play sound走行電高 from 0", vbNullString, 0, 0)
                         pubstr再生中走行効果音 = "走行高速"
                     ElseIf int走行音処理間隔 < 5000 Then
                         mciSendString("play sound走行電中 from 0", vbNullString, 0, 0)
                         pubstr再生中走行効果音 = "走行中速"
                     Else
-                        mciSendString("play sound走行電高 from 0", vbNullString, 0, 0)
+                        mciSendString("play sound走行電低 from 0", vbNullString, 0, 0)
                         pubstr再生中走行効果音 = "走行低速"
                     End If
 

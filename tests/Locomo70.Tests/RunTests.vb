@@ -23,6 +23,17 @@ Public Class RunTests
     <Fact>
     Public Sub Editor_RebuildsTheTrain_SavesIt_AndTheTrainLeavesTheDepot()
         App.Start()
+        ' The maintenance train (type 6) at speed plays the high electric sound that it records,
+        ' the one whose status the depot wait asks for.
+        OpenEditor()
+        Ui(Sub()
+               F.frmSyaryoHensei.rad保線編成.Checked = True
+               F.frmSyaryoHensei.cmd編成.PerformClick()
+           End Sub)
+        Steady()
+        WaitFor(Function() pubstr再生中走行効果音 = "走行高速", 30)
+        Ui(Sub() W710_ＭＣＩオペレーション("status_run_sound"))
+        Assert.Equal("playing", pubstr効果音再生状態)
         OpenEditor()
         Assert.Equal("2nd", pubstrＳＷ車両編成画面)
         Assert.Equal("pause", pubstrTSW_列車運行)
